@@ -23,4 +23,12 @@ Public Class PageTests
                      Cells(html, "td").Select(Function(row) New String() {row(0), row(1), row(2), row(4), row(6)}))
     End Sub
 
+    <Fact>
+    Public Sub CalcManagerComputesTheFormulaColumn()
+        Dim rows As String()() = Cells(New WebClient().DownloadString(Page), "td")
+
+        Assert.Equal({"#Error", "#Error", "#Error", "#Error", "#Error"}, rows.Select(Function(row) row(3)))
+        Assert.Equal({"20", "80", "80", "80", "80"}, rows.Select(Function(row) row(4)))
+    End Sub
+
 End Class
