@@ -1,5 +1,6 @@
 ' Stand-in for the grid control of a commercial web control suite, with only the members that
-' the page calls: it binds one table of a DataSet and renders it as a plain HTML table.
+' the page calls: it binds one table of a DataSet and renders it as a plain HTML table, each
+' cell converted to its column's DataType, and a Custom column's cells through its editor.
 Namespace Global.Infragistics.WebUI.UltraWebGrid
 
     Public Class UltraWebGrid
@@ -35,10 +36,20 @@ Namespace Global.Infragistics.WebUI.UltraWebGrid
                 writer.Write("<th>" & HttpUtility.HtmlEncode(column.Header.Caption) & "</th>")
             Next
             writer.Write("</tr>")
-            For Each values As Object() In Rows
+            For r As Integer = 0 To Rows.Count - 1
                 writer.Write("<tr>")
-                For Each value As Object In values
-                    writer.Write("<td>" & HttpUtility.HtmlEncode(Convert.ToString(value)) & "</td>")
+                For c As Integer = 0 To Columns.Count - 1
+                    Dim column As UltraGridColumn = Columns(c)
+                    Dim value As Object = Rows(r)(c)
+                    If Not String.IsNullOrEmpty(column.DataType) Then value = Convert.ChangeType(value, System.Type.GetType(column.DataType))
+                    writer.Write("<td>")
+                    If column.Type = ColumnType.Custom AndAlso column.AllowUpdate = AllowUpdate.Yes Then
+                        Dim editor As WebSchedule.WebDateChooser = DirectCast(NamingContainer.FindControl(column.EditorControlID), WebSchedule.WebDateChooser)
+                        editor.RenderCell(writer, UniqueID & "$" & r & "_" & c, value)
+                    Else
+                        writer.Write(HttpUtility.HtmlEncode(Convert.ToString(value)))
+                    End If
+                    writer.Write("</td>")
                 Next
                 writer.Write("</tr>")
             Next
