@@ -75,7 +75,7 @@ Partial Class _Default
         ' editors onto different data.
         UltraWebGrid1.Columns(3).Key = "formula1"
         UltraWebGrid1.Columns(3).Header.Caption = "formula1"
-        UltraWebGrid1.Columns(3).Formula = "'"
+        UltraWebGrid1.Columns(3).Formula = "[:formula2] * 2"
 
         UltraWebGrid1.Columns(4).Key = ":formula2"
         UltraWebGrid1.Columns(4).Header.Caption = "formula2"

@@ -39,7 +39,7 @@ Public Class PageTests
     Public Sub CalcManagerComputesTheFormulaColumn()
         Dim rows As String()() = Cells(New WebClient().DownloadString(Page), "td")
 
-        Assert.Equal({"#Error", "#Error", "#Error", "#Error", "#Error"}, rows.Select(Function(row) row(3)))
+        Assert.Equal({"40", "160", "160", "160", "160"}, rows.Select(Function(row) row(3)))
         Assert.Equal({"20", "80", "80", "80", "80"}, rows.Select(Function(row) row(4)))
     End Sub
 
