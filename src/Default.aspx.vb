@@ -13,7 +13,7 @@ Partial Class _Default
 
         ' NewInfraTestRow only builds a row with the table's schema. The row joins the table at
         ' Rows.Add.
-        Dim row0 As DataSet1.InfraTestRow = DirectCast(ds.InfraTest.NewInfraTestRow, DataSet1.InfraTestRow)
+        Dim row0 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
         row0.ID = "1"
         row0.Username = "John"
         row0.password = "fred"
@@ -23,7 +23,7 @@ Partial Class _Default
         row0.type = "first"
         ds.InfraTest.Rows.Add(row0)
 
-        Dim row1 As DataSet1.InfraTestRow = DirectCast(ds.InfraTest.NewInfraTestRow, DataSet1.InfraTestRow)
+        Dim row1 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
         row1.ID = "2"
         row1.Username = "Peter"
         row1.password = "Brown"
@@ -33,7 +33,7 @@ Partial Class _Default
         row1.type = "first"
         ds.InfraTest.Rows.Add(row1)
 
-        Dim row2 As DataSet1.InfraTestRow = DirectCast(ds.InfraTest.NewInfraTestRow, DataSet1.InfraTestRow)
+        Dim row2 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
         row2.ID = "3"
         row2.Username = "Mary"
         row2.password = "john"
@@ -43,7 +43,7 @@ Partial Class _Default
         row2.type = "second"
         ds.InfraTest.Rows.Add(row2)
 
-        Dim r4 As DataSet1.InfraTestRow = DirectCast(ds.InfraTest.NewInfraTestRow, DataSet1.InfraTestRow)
+        Dim r4 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
         r4.ID = "3"
         r4.Username = "Mary"
         r4.password = "john"
@@ -53,7 +53,7 @@ Partial Class _Default
 
         r4.type = "second"
         ds.InfraTest.Rows.Add(r4)
-        Dim r5 As DataSet1.InfraTestRow = DirectCast(ds.InfraTest.NewInfraTestRow, DataSet1.InfraTestRow)
+        Dim r5 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
         r5.ID = "3"
         r5.Username = "Mary"
         r5.password = "john"
