@@ -43,25 +43,25 @@ Partial Class _Default
         row2.type = "second"
         ds.InfraTest.Rows.Add(row2)
 
-        Dim r4 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
-        r4.ID = "3"
-        r4.Username = "Mary"
-        r4.password = "john"
-        r4.formula1 = 70
-        r4.formula2 = 80
-        r4.formula3 = #6/30/2008#
+        Dim row3 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
+        row3.ID = "3"
+        row3.Username = "Mary"
+        row3.password = "john"
+        row3.formula1 = 70
+        row3.formula2 = 80
+        row3.formula3 = #6/30/2008#
 
-        r4.type = "second"
-        ds.InfraTest.Rows.Add(r4)
-        Dim r5 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
-        r5.ID = "3"
-        r5.Username = "Mary"
-        r5.password = "john"
-        r5.formula1 = 70
-        r5.formula2 = 80
-        r5.formula3 = #6/30/2008#
-        r5.type = "second"
-        ds.InfraTest.Rows.Add(r5)
+        row3.type = "second"
+        ds.InfraTest.Rows.Add(row3)
+        Dim row4 As DataSet1.InfraTestRow = ds.InfraTest.NewInfraTestRow
+        row4.ID = "3"
+        row4.Username = "Mary"
+        row4.password = "john"
+        row4.formula1 = 70
+        row4.formula2 = 80
+        row4.formula3 = #6/30/2008#
+        row4.type = "second"
+        ds.InfraTest.Rows.Add(row4)
 
         ' DataBind creates the grid's columns, so every Columns(n) setting below must run after
         ' it.
